@@ -48,6 +48,16 @@ Public Class Form1
     ' Form 1 initialisation
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
+        ' Set colours
+        Colours(0) = Color.White.ToArgb
+        Colours(1) = Color.DarkGray.ToArgb
+        Colours(2) = Color.Tomato.ToArgb
+        Colours(3) = Color.LightSkyBlue.ToArgb
+        Colours(4) = Color.LimeGreen.ToArgb
+        Colours(5) = Color.Khaki.ToArgb
+        Colours(6) = Color.Orchid.ToArgb
+        Colours(7) = Color.CornflowerBlue.ToArgb
+
         ' Set properties
         ClearBitmap()
         Button1.Enabled = False
@@ -58,16 +68,6 @@ Public Class Form1
         RadioButton4.Checked = True
         RadioButton7.Checked = True
         RuleType = "2 col"
-
-        ' Set colours
-        Colours(0) = Color.White.ToArgb
-        Colours(1) = Color.DarkGray.ToArgb
-        Colours(2) = Color.Tomato.ToArgb
-        Colours(3) = Color.LightSkyBlue.ToArgb
-        Colours(4) = Color.LimeGreen.ToArgb
-        Colours(5) = Color.Khaki.ToArgb
-        Colours(6) = Color.Orchid.ToArgb
-        Colours(7) = Color.CornflowerBlue.ToArgb
 
         ' Set and start timer
         Timer1.Interval = 40
