@@ -184,7 +184,7 @@ Public Class Form1
                 For n = 1 To NoOfCells - 1
 
                     ' Extract relevant bits to get new cell value
-                    value = ((cell(n - 1) >> 3) And 1) Or ((cell(n) >> 2) And 2) Or ((cell(n + 1) >> 1) And 4)
+                    value = ((cell(n - 1) >> 1) And 4) Or ((cell(n) >> 2) And 2) Or ((cell(n + 1) >> 3) And 1)
 
                     ' Update cell value with bit determined by value
                     cell(n) = cell(n) Or ((RuleA >> value) And 1)
