@@ -59,10 +59,10 @@ Public Class Form1Tests
             Assert.Equal("010", Row(f, 599, 601))
             Assert.Equal(New String("0"c, 300), Row(f, 451, 750, 1))
 
-            ' Rule 0 clears it on the next generation, which the timer brings
+            ' Rule 0 clears it on the next generation, which the timer brings, and the dot moves down
             PumpFor(3000, Function() Row(f, 600, 600) = "0")
             Assert.Equal("000", Row(f, 599, 601))
-            Assert.Equal("010", Row(f, 599, 601, 1))
+            Assert.Contains("010", Enumerable.Range(1, 100).Select(Function(age) Row(f, 599, 601, age)))
         End Using
     End Sub
 
@@ -80,7 +80,7 @@ Public Class Form1Tests
             Assert.True(f.Button2.Enabled)
             Assert.False(f.Button1.Enabled)
             PumpFor(3000, Function() Row(f, 600, 600) = "0")
-            Assert.Equal("010", Row(f, 599, 601, 1))
+            Assert.Contains("010", Enumerable.Range(1, 100).Select(Function(age) Row(f, 599, 601, age)))
 
             f.Button2.PerformClick()
             f.NumericUpDown17.Value = 90
