@@ -39,6 +39,11 @@ Public Class Form1Tests
         Return states
     End Function
 
+    ' Which of the 2 colour, 3 colour totalizer, 3 colour symmetric and N colour panels can be changed
+    Private Function RulePanelsEnabled(ByVal f As Form1) As Boolean()
+        Return {f.GroupBox1.Enabled, f.GroupBox3.Enabled, f.GroupBox4.Enabled, f.GroupBox7.Enabled}
+    End Function
+
     Private Sub PumpFor(ByVal milliseconds As Integer, Optional ByVal until As Func(Of Boolean) = Nothing)
         Dim clock = Stopwatch.StartNew
         While clock.ElapsedMilliseconds < milliseconds AndAlso (until Is Nothing OrElse Not until())
@@ -52,7 +57,7 @@ Public Class Form1Tests
             f.Show()
             Assert.True(f.Button2.Enabled)
             Assert.False(f.Button1.Enabled)
-            Assert.Equal({True, False, False, False}, {f.GroupBox1.Enabled, f.GroupBox3.Enabled, f.GroupBox4.Enabled, f.GroupBox7.Enabled})
+            Assert.Equal({True, False, False, False}, RulePanelsEnabled(f))
             Assert.Equal(40, f.Timer1.Interval)
 
             ' The single dot is drawn at once, in the 2 colour shade on white
@@ -132,7 +137,7 @@ Public Class Form1Tests
     Public Sub ThreeColourTotalizerRule()
         Using f = PausedForm()
             f.RadioButton2.Checked = True
-            Assert.Equal({False, True, False, False}, {f.GroupBox1.Enabled, f.GroupBox3.Enabled, f.GroupBox4.Enabled, f.GroupBox7.Enabled})
+            Assert.Equal({False, True, False, False}, RulePanelsEnabled(f))
 
             ' Digits for sums 6 to 0
             f.NumericUpDown18.Value = 1473
@@ -152,7 +157,7 @@ Public Class Form1Tests
     Public Sub ThreeColourSymmetricRule()
         Using f = PausedForm()
             f.RadioButton3.Checked = True
-            Assert.Equal({False, False, True, False}, {f.GroupBox1.Enabled, f.GroupBox3.Enabled, f.GroupBox4.Enabled, f.GroupBox7.Enabled})
+            Assert.Equal({False, False, True, False}, RulePanelsEnabled(f))
 
             ' Digits for 222 down to 000
             f.NumericUpDown19.Value = 6
@@ -171,7 +176,7 @@ Public Class Form1Tests
     Public Sub NColourTotalizerRule()
         Using f = PausedForm()
             f.RadioButton11.Checked = True
-            Assert.Equal({False, False, False, True}, {f.GroupBox1.Enabled, f.GroupBox3.Enabled, f.GroupBox4.Enabled, f.GroupBox7.Enabled})
+            Assert.Equal({False, False, False, True}, RulePanelsEnabled(f))
             f.NumericUpDown20.Value = 3
 
             ' New state is the neighbourhood sum Mod 3
