@@ -584,6 +584,9 @@ Public Class Form1
 
     Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.CheckedChanged, RadioButton9.CheckedChanged, RadioButton8.CheckedChanged, RadioButton7.CheckedChanged
 
+        ' The button that is unchecked raises this too: draw the initial state only once
+        If Not CType(sender, RadioButton).Checked Then Exit Sub
+
         InitialCells()
 
         UpdatePicture(MainBitmap)

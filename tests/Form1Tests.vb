@@ -191,6 +191,8 @@ Public Class Form1Tests
         Using f = PausedForm()
             f.RadioButton8.Checked = True
             Assert.Equal("0110", Row(f, 598, 601))
+            ' Drawn once: the single dot from the start is the generation below it
+            Assert.Equal("0010", Row(f, 598, 601, 1))
             f.RadioButton9.Checked = True
             Assert.Equal("0" & New String("1"c, 41) & "0", Row(f, 579, 621))
             f.RadioButton10.Checked = True
